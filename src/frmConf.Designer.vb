@@ -474,7 +474,7 @@ Partial Class frmConf
         Me.btnCHUSR.Name = "btnCHUSR"
         Me.btnCHUSR.Size = New System.Drawing.Size(75, 23)
         Me.btnCHUSR.TabIndex = 5
-        Me.btnCHUSR.Text = "Change Password"
+        Me.btnCHUSR.Text = "Change Username"
         Me.btnCHUSR.UseVisualStyleBackColor = True
         '
         'txtNUSR

@@ -21,10 +21,6 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub frmMain_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Application.Exit()
-    End Sub
-
     Private Sub btnConf_Click(sender As System.Object, e As System.EventArgs) Handles btnConf.Click
         Me.Enabled = False
         frmConf.Show()
@@ -82,10 +78,11 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' With the seventh CFG node at YES a minimized window hides behind the tray icon.
+    ''' With the seventh CFG node at YES a minimized window hides behind the tray icon. While the
+    ''' icon shows, the window is in the tray already: restoring it fires this too.
     ''' </summary>
     Private Sub frmMain_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
-        If Me.WindowState = FormWindowState.Minimized Then
+        If Me.WindowState = FormWindowState.Minimized And Not NotifyIcon1.Visible Then
             If Decrypt_100(LoadCFG()(6).Attributes(1).InnerText) = "YES" Then
                 NotifyIcon1.Visible = True
                 Me.Hide()
