@@ -28,18 +28,8 @@ Public Class frmMain
 
     Private Sub btnVIC_Click(sender As System.Object, e As System.EventArgs) Handles btnVIC.Click
         Dim xnList As XmlNodeList = LoadCFG()
-        Dim VICPath As String
-        ' Third CFG node: default installation, whose folder the second (x86) picks; else the
-        ' fourth holds the custom path.
-        If Decrypt_100(xnList(2).Attributes(1).InnerText) = "YES" Then
-            If Decrypt_100(xnList(1).Attributes(1).InnerText) = "YES" Then
-                VICPath = "C:\Program Files\VMware\Infrastructure\Virtual Infrastructure Client\Launcher\VpxClient.exe"
-            Else
-                VICPath = "C:\Program Files (x86)\VMware\Infrastructure\Virtual Infrastructure Client\Launcher\VpxClient.exe"
-            End If
-        Else
-            VICPath = Decrypt_100(xnList(3).Attributes(1).InnerText)
-        End If
+        ' Third CFG node: default installation YES/NO; the fourth holds the custom path.
+        Dim VICPath As String = ClientPath(xnList, Decrypt_100(xnList(2).Attributes(1).InnerText), "VMware\Infrastructure\Virtual Infrastructure Client\Launcher\VpxClient.exe", Decrypt_100(xnList(3).Attributes(1).InnerText))
         Dim VICArgs As String = ""
         If Decrypt_100(xnList(0).Attributes(1).InnerText) = "YES" Then
             Select Case Decrypt_110(xnList(0).Attributes(2).InnerText)
@@ -56,18 +46,18 @@ Public Class frmMain
 
     Private Sub btnPutty_Click(sender As System.Object, e As System.EventArgs) Handles btnPutty.Click
         Dim xnList As XmlNodeList = LoadCFG()
-        Dim PuttyPath As String
-        If Decrypt_100(xnList(8).Attributes(1).InnerText) = "YES" Then
-            If Decrypt_100(xnList(1).Attributes(1).InnerText) = "YES" Then
-                PuttyPath = "C:\Program Files\PuTTY\putty.exe"
-            Else
-                PuttyPath = "C:\Program Files (x86)\PuTTY\putty.exe"
-            End If
-        Else
-            PuttyPath = Decrypt_110(xnList(8).Attributes(2).InnerText)
-        End If
-        StartClient(PuttyPath, "")
+        StartClient(ClientPath(xnList, Decrypt_100(xnList(8).Attributes(1).InnerText), "PuTTY\putty.exe", Decrypt_110(xnList(8).Attributes(2).InnerText)), "")
     End Sub
+
+    ''' <summary>
+    ''' A default installation lies under Program Files for x86 (second CFG node YES) and under
+    ''' Program Files (x86) for x64; else the custom path counts.
+    ''' </summary>
+    Private Function ClientPath(ByVal xnList As XmlNodeList, ByVal IsDefault As String, ByVal Folder As String, ByVal CustomPath As String) As String
+        If IsDefault <> "YES" Then Return CustomPath
+        If Decrypt_100(xnList(1).Attributes(1).InnerText) = "YES" Then Return "C:\Program Files\" & Folder
+        Return "C:\Program Files (x86)\" & Folder
+    End Function
 
     Private Sub StartClient(ByVal ClientPath As String, ByVal ClientArgs As String)
         If System.IO.File.Exists(ClientPath) Then

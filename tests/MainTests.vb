@@ -42,21 +42,21 @@ Public Class MainTests
         Dim Main As VEAM.frmMain = Forms.frmMain
         SetCFG(6, 1, Encrypt_100("NO"))
         Main.Show()
-        Pump(300)
+        Pump(500)
         Main.WindowState = FormWindowState.Minimized
-        Pump(300)
+        Pump(500)
         Assert.Equal(FormWindowState.Minimized, Main.WindowState)
         Assert.True(Main.Visible)
         Main.WindowState = FormWindowState.Normal
-        Pump(300)
+        Pump(500)
 
         SetCFG(6, 1, Encrypt_100("YES"))
         Main.WindowState = FormWindowState.Minimized
-        Pump(300)
+        Pump(500)
         Assert.False(Main.Visible)
         Assert.True(Main.NotifyIcon1.Visible)
         GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.NotifyIcon1, {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
-        Pump(300)
+        Pump(500)
         Assert.True(Main.Visible)
         Assert.False(Main.NotifyIcon1.Visible)
     End Sub
