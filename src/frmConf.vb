@@ -159,15 +159,17 @@ Public Class frmConf
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        OpenFileDialog.ShowDialog()
-        CITC = OpenFileDialog.FileName
-        txtBrowse.Text = CITC
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            CITC = OpenFileDialog.FileName
+            txtBrowse.Text = CITC
+        End If
     End Sub
 
     Private Sub btnPuBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPuBrowse.Click
-        OpenFileDialog.ShowDialog()
-        PITC = OpenFileDialog.FileName
-        txtPuBrowse.Text = PITC
+        If OpenFileDialog.ShowDialog() = DialogResult.OK Then
+            PITC = OpenFileDialog.FileName
+            txtPuBrowse.Text = PITC
+        End If
     End Sub
 
     Private Sub btnSnE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSnE.Click
@@ -246,11 +248,11 @@ Public Class frmConf
         XDOC.Load(CFGF)
         Dim XDOCNODE As XmlNodeList
         XDOCNODE = XDOC.DocumentElement.SelectNodes("/General_Config/Main_Config/CFG")
-        If CMKUSER = Decrypt_120(XDOCNODE(4).Attributes(0).InnerText) And CMKPASS = Decrypt_100(XDOCNODE(4).Attributes(1).InnerText) Then
+        If CMKUSER = Decrypt_120(XDOCNODE(4).Attributes(0).InnerText) And PasswordMatches(CMKPASS, XDOCNODE(4).Attributes(1).InnerText) Then
             ' Empty or mismatched new passwords leave the file unchanged and show no message.
             If NMKPASS <> "" And NMKPASS2 <> "" Then
                 If NMKPASS = NMKPASS2 Then
-                    XDOCNODE(4).Attributes(1).InnerText = Encrypt_100(NMKPASS)
+                    XDOCNODE(4).Attributes(1).InnerText = HashPassword(NMKPASS)
                     XDOC.Save(CFGF)
                     txtCMKUSR.Text = ""
                     txtCMKPAS.Text = ""
@@ -275,20 +277,17 @@ Public Class frmConf
         XDOC.Load(CFGF)
         Dim XDOCNODE As XmlNodeList
         XDOCNODE = XDOC.DocumentElement.SelectNodes("/General_Config/Main_Config/CFG")
-        ' The confirmation check runs before the credentials check. A matching confirmation with a
-        ' wrong username or password ends without a message, and a mismatched confirmation shows
-        ' the "incorrect" message.
-        If CPASS <> "" And CPASS2 <> "" And CPASS = CPASS2 Then
-            If CUSER = Decrypt_120(XDOCNODE(4).Attributes(0).InnerText) And CPASS = Decrypt_100(XDOCNODE(4).Attributes(1).InnerText) Then
-                ' An empty new username is stored as is.
-                XDOCNODE(4).Attributes(0).InnerText = Encrypt_120(NUSER)
-                XDOC.Save(CFGF)
-                txtCUSR.Text = ""
-                txtCPAS.Text = ""
-                txtCPAS2.Text = ""
-                txtNUSR.Text = ""
-                MsgBox("Old username changed, use new username for access to this application in future", MsgBoxStyle.Information, "Old username changed successfully")
-            End If
+        ' A mismatched confirmation and a wrong username or password both show the "incorrect"
+        ' message.
+        If CPASS <> "" And CPASS2 <> "" And CPASS = CPASS2 And CUSER = Decrypt_120(XDOCNODE(4).Attributes(0).InnerText) And PasswordMatches(CPASS, XDOCNODE(4).Attributes(1).InnerText) Then
+            ' An empty new username is stored as is.
+            XDOCNODE(4).Attributes(0).InnerText = Encrypt_120(NUSER)
+            XDOC.Save(CFGF)
+            txtCUSR.Text = ""
+            txtCPAS.Text = ""
+            txtCPAS2.Text = ""
+            txtNUSR.Text = ""
+            MsgBox("Old username changed, use new username for access to this application in future", MsgBoxStyle.Information, "Old username changed successfully")
         Else
             MsgBox("Current username/password is not correct, try again!", MsgBoxStyle.Exclamation, "Incorrect username/password")
             txtCUSR.Focus()

@@ -24,11 +24,11 @@ Public Class frmMasterKey
         ' Picked by position: fifth CFG node, first attribute username, second password.
         ' Reordering nodes or attributes changes what is read.
         Dim Allow_Me_Pass_MKU As String = Decrypt_120(xnList(4).Attributes(0).InnerText)
-        Dim Allow_Me_Pass_MKP As String = Decrypt_100(xnList(4).Attributes(1).InnerText)
+        Dim Allow_Me_Pass_MKP As String = xnList(4).Attributes(1).InnerText
 
         ' Both fields must be filled before comparing.
         If txtMKU.Text <> "" And txtMKP.Text <> "" Then
-            If txtMKU.Text = Allow_Me_Pass_MKU And txtMKP.Text = Allow_Me_Pass_MKP Then
+            If txtMKU.Text = Allow_Me_Pass_MKU And PasswordMatches(txtMKP.Text, Allow_Me_Pass_MKP) Then
                 frmMain.Show()
                 Me.Close()
             Else

@@ -30,6 +30,28 @@ Module modCrypt
         Return DecryptWith("VEAM EncCFG 120", CipherText)
     End Function
 
+    ''' <summary>
+    ''' The master key's password is no cipher's value but a salted hash: PBKDF2 (SHA-256) with a
+    ''' random salt that leads the Base64 text, so the file does not give the password back.
+    ''' </summary>
+    Public Function HashPassword(ByVal Password As String) As String
+        Dim Salt(15) As Byte
+        Using Rng As RandomNumberGenerator = RandomNumberGenerator.Create()
+            Rng.GetBytes(Salt)
+        End Using
+        Return HashWith(Salt, Password)
+    End Function
+
+    Public Function PasswordMatches(ByVal Password As String, ByVal Stored As String) As Boolean
+        Return HashWith(Convert.FromBase64String(Stored).Take(16).ToArray(), Password) = Stored
+    End Function
+
+    Private Function HashWith(ByVal Salt() As Byte, ByVal Password As String) As String
+        Using Kdf As New Rfc2898DeriveBytes(Password, Salt, 10000, HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(Salt.Concat(Kdf.GetBytes(32)).ToArray())
+        End Using
+    End Function
+
     Private Function NewAes(ByVal KeyName As String) As Aes
         Dim AesAlg As Aes = Aes.Create()
         Using Sha As SHA256 = SHA256.Create()

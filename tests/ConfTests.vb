@@ -19,6 +19,10 @@ Public Class ConfTests
         Conf.txtBrowse.Text = "/opt/vic/vpxclient.exe"
         Conf.rbtnPITC.Checked = True
         Conf.txtPuBrowse.Text = "/opt/putty/putty"
+        Conf.TabControl1.SelectedTab = Conf.TabPage2
+        MsgBoxOf(AddressOf Conf.btnBrowse.PerformClick)
+        Conf.TabControl1.SelectedTab = Conf.TabPage5
+        MsgBoxOf(AddressOf Conf.btnPuBrowse.PerformClick)
         Conf.btnSnE.PerformClick()
         Assert.True(Forms.frmMain.Enabled)
 
@@ -69,6 +73,9 @@ Public Class ConfTests
 
         Conf.txtCMKPAS.Text = "veam"
         Assert.StartsWith("Old password changed", MsgBoxOf(AddressOf Conf.btnCHPAS.PerformClick))
+        Dim XDOC As New Xml.XmlDocument
+        XDOC.Load("EncCFG.xml")
+        Assert.True(PasswordMatches("n3w", XDOC.SelectNodes("/General_Config/Main_Config/CFG")(4).Attributes(1).InnerText))
         Conf.btnQuit.PerformClick()
         Forms.frmMain.Close()
         Assert.False(MasterKeyOpens("admin", "veam"))

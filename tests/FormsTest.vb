@@ -48,15 +48,16 @@ Public MustInherit Class FormsTest
     End Sub
 
     ''' <summary>
-    ''' Runs Act and closes the MsgBox it opens (under Mono it waits for a click); returns the box's
-    ''' text, or Nothing when none opened.
+    ''' Runs Act and closes the MsgBox or file dialog it opens, as Cancel would (under Mono both wait
+    ''' for a click); returns the box's text, or Nothing when no MsgBox opened.
     ''' </summary>
     Protected Function MsgBoxOf(ByVal Act As Action) As String
         Dim Said As String = Nothing
         Using Closer As New Timer With {.Interval = 100}
             AddHandler Closer.Tick, Sub()
-                                        For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(F) F.GetType().Name = "MessageBoxForm").ToList()
-                                            Said = CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box))
+                                        For Each Box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(F) F.Modal).ToList()
+                                            Dim Text As FieldInfo = Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                            If Text IsNot Nothing Then Said = CStr(Text.GetValue(Box))
                                             Box.Close()
                                         Next
                                     End Sub
