@@ -313,7 +313,7 @@ Public Class frmConf
         If chboxLOFM.Checked = True Then
             cmbLOFM.Enabled = True
             ' Index 0 is "English (Defualt)".
-            cmbLOFM.SelectedIndex = CInt("0")
+            cmbLOFM.SelectedIndex = 0
         Else
             cmbLOFM.Enabled = False
         End If
