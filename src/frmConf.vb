@@ -18,7 +18,7 @@ Public Class frmConf
         frmMain.Enabled = True
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuit.Click
+    Private Sub btnQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuit.Click
         frmMain.Focus()
         frmMain.Enabled = True
         Me.Close()
