@@ -49,10 +49,10 @@ Public Class frmMasterKey
 
         Dim xnList As XmlNodeList = xmlDoc.DocumentElement.SelectNodes("/General_Config/Main_Config/CFG")
 
-        Dim IsAskMasterKey As String = ""
+        Dim IsShowSplash As String = ""
         ' Sixth CFG node, second attribute; only an exact "NO" closes frmChecker.
-        IsAskMasterKey = Decrypt_100(xnList(5).Attributes(1).InnerText)
-        If IsAskMasterKey = "NO" Then
+        IsShowSplash = Decrypt_100(xnList(5).Attributes(1).InnerText)
+        If IsShowSplash = "NO" Then
             frmChecker.Close()
         End If
 
